@@ -37,7 +37,7 @@ Public Class stfuSwitch
         End If
 
         ' Both labels sit at the same spot; only one is shown, and each click swaps them.
-        If Functions.getmute() = False Then
+        If Functions.getmute() = True Then
             LabelMute.Visible = True
             LabelUnmute.Visible = False
         Else
@@ -153,9 +153,9 @@ Public Class stfuSwitch
                 keyValueMod.Add("Alt")
             End If
 
-            ' Keys 33 to 111 cover PageUp through numpad Divide. Modifier keys fall outside this
+            ' Keys 33 to 135 cover PageUp through F24. Modifier keys fall outside this
             ' range, so the last such key is kept until a switch clears it.
-            If Key >= 33 AndAlso Key <= 111 Then
+            If Key >= 33 AndAlso Key <= 135 Then
                 ModifierTemp.Text = Key.ToString
             End If
 
@@ -188,7 +188,7 @@ Public Class stfuSwitch
                 keyValueMod.Add("Alt")
             End If
 
-            If Key >= 33 AndAlso Key <= 111 Then
+            If Key >= 33 AndAlso Key <= 135 Then
                 LabelKeyTemp.Text = Key.ToString
             End If
             TextBoxHotkey.Text = String.Join("+", keyValueMod)
