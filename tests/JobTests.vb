@@ -82,6 +82,10 @@ Public Class JobTests
         My.Settings.Reload()
         Assert.Equal("Alt+F2", My.Settings.Hotkey)
         Assert.Equal("False", My.Settings.Runonstartup)
+
+        Dim shutdown As New FormClosingEventArgs(CloseReason.WindowsShutDown, False)
+        form.GetType().GetMethod("Form1_FormClosing", Hidden).Invoke(form, {form, shutdown})
+        Assert.False(shutdown.Cancel)
     End Sub
 
     <Fact>
