@@ -58,9 +58,9 @@ Public Class stfuSwitch
         Functions.SetValues()
         Functions.RefreshInformation()
         My.Settings.Save()
-        ' Cancelling keeps the app alive in the tray when the user closes the window, which only hides
-        ' it, after the values are applied and the settings saved. A shutdown, logoff or exit closes it.
-        e.Cancel = (e.CloseReason = CloseReason.UserClosing)
+        ' Cancelling keeps the app alive in the tray; closing only hides the form, after the values
+        ' are applied and the settings saved. A Windows shutdown or logoff is not cancelled.
+        e.Cancel = (e.CloseReason <> CloseReason.WindowsShutDown)
     End Sub
 
     Private Sub devicesBox_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles devicesBox.SelectedIndexChanged
