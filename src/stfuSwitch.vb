@@ -3,7 +3,7 @@ Imports Microsoft.Win32
 Public Class stfuSwitch
     Private WithEvents kbHook As New api_declare.KeyboardHook
 
-    Private Sub Form1_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+    Private Sub stfuSwitch_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Dim desktopWorkingArea As System.Drawing.Rectangle = System.Windows.Forms.Screen.PrimaryScreen.Bounds
         Dim desktopX = desktopWorkingArea.Width
         Dim desktopY = desktopWorkingArea.Height
@@ -48,12 +48,12 @@ Public Class stfuSwitch
         check_sob()
         Functions.RefreshInformation()
     End Sub
-    Private Sub Form1_Resize(sender As Object, e As EventArgs) Handles MyBase.Resize
+    Private Sub stfuSwitch_Resize(sender As Object, e As EventArgs) Handles MyBase.Resize
         If Me.Visible = True Then
             Me.Visible = False
         End If
     End Sub
-    Private Sub Form1_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
+    Private Sub stfuSwitch_FormClosing(sender As Object, e As FormClosingEventArgs) Handles MyBase.FormClosing
         Me.Visible = False
         Functions.SetValues()
         Functions.RefreshInformation()
@@ -78,7 +78,7 @@ Public Class stfuSwitch
         Functions.RefreshInformation()
     End Sub
 
-    Private Sub CheckBox1_CheckedChanged(sender As Object, e As EventArgs) Handles CheckRunOnStart.CheckedChanged
+    Private Sub CheckRunOnStart_CheckedChanged(sender As Object, e As EventArgs) Handles CheckRunOnStart.CheckedChanged
         check_sob()
     End Sub
 
@@ -200,11 +200,11 @@ Public Class stfuSwitch
 
     End Sub
 
-    Private Sub Label8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles clickSwitch.Click
+    Private Sub clickSwitch_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles clickSwitch.Click
         Functions.NxtInline()
     End Sub
 
-    Private Sub LabelTestSound_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LabelUnmute.Click
+    Private Sub LabelUnmute_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LabelUnmute.Click
         LabelUnmute.Visible = False
         LabelMute.Visible = True
         Functions.Mute()

@@ -84,7 +84,7 @@ Public Class JobTests
         Assert.Equal("False", My.Settings.Runonstartup)
 
         Dim shutdown As New FormClosingEventArgs(CloseReason.WindowsShutDown, False)
-        form.GetType().GetMethod("Form1_FormClosing", Hidden).Invoke(form, {form, shutdown})
+        form.GetType().GetMethod("stfuSwitch_FormClosing", Hidden).Invoke(form, {form, shutdown})
         Assert.False(shutdown.Cancel)
     End Sub
 
