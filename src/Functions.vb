@@ -8,7 +8,7 @@ Module Functions
         api_declare.SetMute(True)
     End Sub
 
-    Public Sub Umute()
+    Public Sub Unmute()
         api_declare.SetMute(False)
     End Sub
 

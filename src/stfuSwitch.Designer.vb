@@ -39,8 +39,8 @@ Partial Class stfuSwitch
         Me.nfi = New System.Windows.Forms.NotifyIcon(Me.components)
         Me.clickSwitch = New System.Windows.Forms.Label()
         Me.LabelKeyTemp = New System.Windows.Forms.Label()
-        Me.LeadKeyTemp = New System.Windows.Forms.Label()
-        Me.ModifierTemp = New System.Windows.Forms.Label()
+        Me.PressedHotkeyTemp = New System.Windows.Forms.Label()
+        Me.PressedKeyTemp = New System.Windows.Forms.Label()
         Me.TimerGoProcess = New System.Windows.Forms.Timer(Me.components)
         Me.GroupBoxDevices.SuspendLayout()
         Me.GroupBoxSettings.SuspendLayout()
@@ -229,23 +229,23 @@ Partial Class stfuSwitch
         Me.LabelKeyTemp.TabIndex = 12
         Me.LabelKeyTemp.Visible = False
         '
-        'LeadKeyTemp
+        'PressedHotkeyTemp
         '
-        Me.LeadKeyTemp.AutoSize = True
-        Me.LeadKeyTemp.Location = New System.Drawing.Point(260, 163)
-        Me.LeadKeyTemp.Name = "LeadKeyTemp"
-        Me.LeadKeyTemp.Size = New System.Drawing.Size(0, 13)
-        Me.LeadKeyTemp.TabIndex = 13
-        Me.LeadKeyTemp.Visible = False
+        Me.PressedHotkeyTemp.AutoSize = True
+        Me.PressedHotkeyTemp.Location = New System.Drawing.Point(260, 163)
+        Me.PressedHotkeyTemp.Name = "PressedHotkeyTemp"
+        Me.PressedHotkeyTemp.Size = New System.Drawing.Size(0, 13)
+        Me.PressedHotkeyTemp.TabIndex = 13
+        Me.PressedHotkeyTemp.Visible = False
         '
-        'ModifierTemp
+        'PressedKeyTemp
         '
-        Me.ModifierTemp.AutoSize = True
-        Me.ModifierTemp.Location = New System.Drawing.Point(263, 188)
-        Me.ModifierTemp.Name = "ModifierTemp"
-        Me.ModifierTemp.Size = New System.Drawing.Size(0, 13)
-        Me.ModifierTemp.TabIndex = 14
-        Me.ModifierTemp.Visible = False
+        Me.PressedKeyTemp.AutoSize = True
+        Me.PressedKeyTemp.Location = New System.Drawing.Point(263, 188)
+        Me.PressedKeyTemp.Name = "PressedKeyTemp"
+        Me.PressedKeyTemp.Size = New System.Drawing.Size(0, 13)
+        Me.PressedKeyTemp.TabIndex = 14
+        Me.PressedKeyTemp.Visible = False
         '
         'TimerGoProcess
         '
@@ -259,8 +259,8 @@ Partial Class stfuSwitch
         Me.BackColor = System.Drawing.Color.White
         Me.ClientSize = New System.Drawing.Size(346, 211)
         Me.Controls.Add(Me.clickSwitch)
-        Me.Controls.Add(Me.ModifierTemp)
-        Me.Controls.Add(Me.LeadKeyTemp)
+        Me.Controls.Add(Me.PressedKeyTemp)
+        Me.Controls.Add(Me.PressedHotkeyTemp)
         Me.Controls.Add(Me.LabelKeyTemp)
         Me.Controls.Add(Me.GroupBoxSettings)
         Me.Controls.Add(Me.GroupBoxDevices)
@@ -298,8 +298,8 @@ Partial Class stfuSwitch
     Friend WithEvents clickSwitch As System.Windows.Forms.Label
     Friend WithEvents LabelUnmute As System.Windows.Forms.Label
     Friend WithEvents LabelKeyTemp As System.Windows.Forms.Label
-    Friend WithEvents LeadKeyTemp As System.Windows.Forms.Label
-    Friend WithEvents ModifierTemp As System.Windows.Forms.Label
+    Friend WithEvents PressedHotkeyTemp As System.Windows.Forms.Label
+    Friend WithEvents PressedKeyTemp As System.Windows.Forms.Label
     Friend WithEvents LabelMute As System.Windows.Forms.Label
     Friend WithEvents ButtonSoundCheck As System.Windows.Forms.Button
     Friend WithEvents TimerGoProcess As System.Windows.Forms.Timer

@@ -4,9 +4,9 @@ Public Class stfuSwitch
     Private WithEvents kbHook As New api_declare.KeyboardHook
 
     Private Sub stfuSwitch_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim desktopWorkingArea As System.Drawing.Rectangle = System.Windows.Forms.Screen.PrimaryScreen.Bounds
-        Dim desktopX = desktopWorkingArea.Width
-        Dim desktopY = desktopWorkingArea.Height
+        Dim screenBounds As System.Drawing.Rectangle = System.Windows.Forms.Screen.PrimaryScreen.Bounds
+        Dim desktopX = screenBounds.Width
+        Dim desktopY = screenBounds.Height
 
         ' Bounds is the whole screen, taskbar included, so the form sits 360 by 280 in from the
         ' bottom right corner.
@@ -26,8 +26,8 @@ Public Class stfuSwitch
 
         MyToolTip.SetToolTip(Me.clickSwitch, "Click to switch to next selected device.")
         Me.TextBoxHotkey.Text = My.Settings.Hotkey
-        Me.ModifierTemp.Text = ""
-        Me.LeadKeyTemp.Text = ""
+        Me.PressedKeyTemp.Text = ""
+        Me.PressedHotkeyTemp.Text = ""
 
         ' The setting is compared as the text "True".
         If My.Settings.Runonstartup = "True" Then
@@ -109,8 +109,8 @@ Public Class stfuSwitch
     End Sub
 
     Public Sub check_sob()
-        Dim T As String = Application.ExecutablePath
-        Dim ST As String = Application.StartupPath
+        Dim targetPath As String = Application.ExecutablePath
+        Dim startupPath As String = Application.StartupPath
 
         If CheckRunOnStart.Checked Then
             ' An existing shortcut is left unchanged.
@@ -118,10 +118,10 @@ Public Class stfuSwitch
                 Dim shell = CreateObject("WScript.Shell")
                 Dim shortcut = shell.CreateShortcut(My.Computer.FileSystem.SpecialDirectories.Programs & "\Startup\stfuSoundSwitch.lnk")
 
-                shortcut.TargetPath = T
-                shortcut.WorkingDirectory = ST & "\"
+                shortcut.TargetPath = targetPath
+                shortcut.WorkingDirectory = startupPath & "\"
                 shortcut.WindowStyle = 6
-                shortcut.IconLocation = T & "," & CStr(0)
+                shortcut.IconLocation = targetPath & "," & CStr(0)
                 shortcut.Save()
             End If
         Else
@@ -156,21 +156,21 @@ Public Class stfuSwitch
             ' Keys 33 to 135 cover PageUp through F24. Modifier keys fall outside this
             ' range, so the last such key is kept until a switch clears it.
             If Key >= 33 AndAlso Key <= 135 Then
-                ModifierTemp.Text = Key.ToString
+                PressedKeyTemp.Text = Key.ToString
             End If
 
             ' A KeyUp carries one key, so at most one modifier name is added. For the hotkey
             ' "Ctrl+F9", releasing F9 gives "+F9" and releasing Ctrl then gives "Ctrl+F9", which
             ' matches.
-            LeadKeyTemp.Text = String.Join("+", keyValueMod)
-            LeadKeyTemp.Text = LeadKeyTemp.Text & "+" & ModifierTemp.Text
+            PressedHotkeyTemp.Text = String.Join("+", keyValueMod)
+            PressedHotkeyTemp.Text = PressedHotkeyTemp.Text & "+" & PressedKeyTemp.Text
 
-            If TextBoxHotkey.Text = LeadKeyTemp.Text Then
+            If TextBoxHotkey.Text = PressedHotkeyTemp.Text Then
                 ' The hotkey does nothing while the device list is empty.
                 If devicesBox.Items.Count <> 0 Then
                     Functions.NxtInline()
-                    ModifierTemp.Text = ""
-                    LeadKeyTemp.Text = ""
+                    PressedKeyTemp.Text = ""
+                    PressedHotkeyTemp.Text = ""
 
                 End If
             End If
@@ -213,7 +213,7 @@ Public Class stfuSwitch
     Private Sub LabelMute_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles LabelMute.Click
         LabelMute.Visible = False
         LabelUnmute.Visible = True
-        Functions.Umute()
+        Functions.Unmute()
     End Sub
 
     Private Sub ButtonSoundCheck_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonSoundCheck.Click

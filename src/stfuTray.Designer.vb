@@ -29,7 +29,7 @@ Partial Class stfuTray
         Me.ToolStripSeparator1 = New System.Windows.Forms.ToolStripSeparator()
         Me.PlaybackDevicesToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.SoundMixerToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.traymenu = New System.Windows.Forms.ToolStripSeparator()
+        Me.ToolStripSeparator2 = New System.Windows.Forms.ToolStripSeparator()
         Me.ExitToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ContextMenuStrip1.SuspendLayout()
         Me.SuspendLayout()
@@ -37,7 +37,7 @@ Partial Class stfuTray
         'ContextMenuStrip1
         '
         Me.ContextMenuStrip1.BackColor = System.Drawing.Color.White
-        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AboutToolStripMenuItem, Me.ToolStripSeparator1, Me.PlaybackDevicesToolStripMenuItem, Me.SoundMixerToolStripMenuItem, Me.traymenu, Me.ExitToolStripMenuItem})
+        Me.ContextMenuStrip1.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.AboutToolStripMenuItem, Me.ToolStripSeparator1, Me.PlaybackDevicesToolStripMenuItem, Me.SoundMixerToolStripMenuItem, Me.ToolStripSeparator2, Me.ExitToolStripMenuItem})
         Me.ContextMenuStrip1.Name = "ContextMenuStrip1"
         Me.ContextMenuStrip1.Size = New System.Drawing.Size(200, 104)
         '
@@ -68,10 +68,10 @@ Partial Class stfuTray
         Me.SoundMixerToolStripMenuItem.Size = New System.Drawing.Size(199, 22)
         Me.SoundMixerToolStripMenuItem.Text = "Sound Mixer"
         '
-        'traymenu
+        'ToolStripSeparator2
         '
-        Me.traymenu.Name = "traymenu"
-        Me.traymenu.Size = New System.Drawing.Size(196, 6)
+        Me.ToolStripSeparator2.Name = "ToolStripSeparator2"
+        Me.ToolStripSeparator2.Size = New System.Drawing.Size(196, 6)
         '
         'ExitToolStripMenuItem
         '
@@ -101,7 +101,7 @@ Partial Class stfuTray
     Friend WithEvents PlaybackDevicesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents AboutToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents traymenu As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
     Friend WithEvents ExitToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents SoundMixerToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
 End Class
