@@ -69,7 +69,6 @@ Public Class stfuSwitch
 
         For Each itm As Object In devicesBox.CheckedItems
             previous = previous & itm.ToString() & ";"
-            Dim index = devicesBox.Items.IndexOf(itm)
         Next
 
         ' Names are stored semicolon-terminated, for example "Speakers;Headphones;". The value is
@@ -121,7 +120,7 @@ Public Class stfuSwitch
                 shortcut.TargetPath = targetPath
                 shortcut.WorkingDirectory = startupPath & "\"
                 shortcut.WindowStyle = 6
-                shortcut.IconLocation = targetPath & "," & CStr(0)
+                shortcut.IconLocation = targetPath & ",0"
                 shortcut.Save()
             End If
         Else
@@ -136,9 +135,6 @@ Public Class stfuSwitch
         ' While the hotkey box has focus, key releases record a new hotkey instead of switching
         ' devices.
         If TextBoxHotkey.Focused = False Then
-            Dim ks() As String
-            ks = Split(My.Settings.Selected, ";")
-
             Dim keyValueMod As New List(Of String)
 
             If Key.ToString = "LControlKey" Or Key.ToString = "RControlKey" Then
@@ -153,9 +149,9 @@ Public Class stfuSwitch
                 keyValueMod.Add("Alt")
             End If
 
-            ' Keys 33 to 135 cover PageUp through F24. Modifier keys fall outside this
+            ' Keys PageUp through F24 are taken. Modifier keys fall outside this
             ' range, so the last such key is kept until a switch clears it.
-            If Key >= 33 AndAlso Key <= 135 Then
+            If Key >= Keys.PageUp AndAlso Key <= Keys.F24 Then
                 PressedKeyTemp.Text = Key.ToString
             End If
 
@@ -188,7 +184,7 @@ Public Class stfuSwitch
                 keyValueMod.Add("Alt")
             End If
 
-            If Key >= 33 AndAlso Key <= 135 Then
+            If Key >= Keys.PageUp AndAlso Key <= Keys.F24 Then
                 LabelKeyTemp.Text = Key.ToString
             End If
             TextBoxHotkey.Text = String.Join("+", keyValueMod)

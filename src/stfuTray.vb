@@ -19,10 +19,9 @@ Public Class stfuTray
         Close()
     End Sub
     Private Sub PlaybackDevicesToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PlaybackDevicesToolStripMenuItem.Click
-        ' Style 1 opens the window at normal size with focus.
-        Shell("c:\windows\system32\control.exe /name Microsoft.Sound", 1)
+        Shell("c:\windows\system32\control.exe /name Microsoft.Sound", AppWinStyle.NormalFocus)
     End Sub
     Private Sub SoundMixerToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles SoundMixerToolStripMenuItem.Click
-        Shell("c:\windows\system32\SndVol.exe", 1)
+        Shell("c:\windows\system32\SndVol.exe", AppWinStyle.NormalFocus)
     End Sub
 End Class
